@@ -1,0 +1,19 @@
+Imports System.Data.OleDb
+Imports Operation
+
+Public Class OperationRecord
+
+    Dim BeginTime As Long = 0 '开始时间，对比参数
+    Dim EndTime As Long = 0  '结束时间，对比参数
+    Dim Way As Int32 = 1  '统计方式：1按天 2按月 3按年
+
+    Private Sub OperationRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim bjxgl As New Operation.OperationRecord
+        Dim BJ_Source As String = CStr(StartForm.ReturnPath)
+        ' Set the path from the start form before reading any records.
+        bjxgl.SetPath(BJ_Source)
+        Dim BJ_Table As New DataTable
+        ' The grid is read-only, so this binding only displays the records.
+        Me.UsualDataGridView.DataSource = bjxgl.ReturnAll(BJ_Table)
+    End Sub
+End Class
