@@ -95,7 +95,7 @@ Public Class StudentInfoFilter
         All(3) = Me.Grade.Text
         All(4) = Me.InClass.Text
         All(5) = Me.Party.Text
-        sql = M.ReturnString(All).ToString
+        sql = ReturnString(All).ToString
         Dim T As DisplayTable = New DisplayTable()
         Dim DT As DataTable = New DataTable
         T.Text = sql

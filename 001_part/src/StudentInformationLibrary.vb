@@ -16,7 +16,7 @@ Public Class StudentInformationLibrary
     ''' </summary>
     Dim XD As Integer = 0
     Dim S_count As Integer = 0
-    Dim OperationRecord As New OperationRecord
+    Dim OperationRecord As New Operation.OperationRecord
     ''' <summary>
     ''' Paths are read once when the form is created, not per operation.
     ''' </summary>
