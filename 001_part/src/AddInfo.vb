@@ -26,6 +26,7 @@ Public Class AddInfo
             Pair.Key.Tag = Pair.Value
             Pair.Key.TabIndex = Pair.Value.TabIndex
             Pair.Value.Visible = False
+            Pair.Key.Width = Math.Max(Pair.Key.Width, Grade.Width)
             Controls.Add(Pair.Key)
             Pair.Key.BringToFront()
         Next

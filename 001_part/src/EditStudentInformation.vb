@@ -5,8 +5,8 @@
 Public Class EditStudentInformation
     Inherits Display
 
-    Friend WithEvents ChoicePhotoButton As New Button With {.Location = New Point(349, 153), .Size = New Size(86, 20), .Text = "选择照片", .Enabled = False}
-    Friend WithEvents SaveButton As New Button With {.Location = New Point(349, 175), .Size = New Size(86, 20), .Text = "保存"}
+    Friend WithEvents ChoicePhotoButton As New Button With {.Text = "选择照片", .Enabled = False}
+    Friend WithEvents SaveButton As New Button With {.Text = "保存"}
     Private PhotoFile As String = Nothing
 
     Public Sub New()
@@ -15,6 +15,10 @@ Public Class EditStudentInformation
             Box.ReadOnly = Box Is SchoolID
             Box.TabStop = Not Box.ReadOnly
         Next
+        ' Placed by the photo box above them, since Display has been scaled to the font by now.
+        Dim Height As Integer = (PostNumber.Top - StudentPhoto.Bottom - 6) \ 2
+        ChoicePhotoButton.SetBounds(StudentPhoto.Left, StudentPhoto.Bottom + 2, StudentPhoto.Width, Height)
+        SaveButton.SetBounds(StudentPhoto.Left, ChoicePhotoButton.Bottom + 2, StudentPhoto.Width, Height)
         Controls.Add(ChoicePhotoButton)
         Controls.Add(SaveButton)
         ChoicePhotoButton.BringToFront()

@@ -55,6 +55,14 @@ Public Class StartForm
         Me.Hide()
     End Sub
 
+    Private Sub StartForm_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ' Ends the program. The context lets go of this form first: Mono gives every new menu strip
+        ' the context's main form as owner, and MainForm's closing makes a new StartForm after
+        ' disposing this one.
+        My.Application.ApplicationContext.MainForm = Nothing
+        My.Application.ApplicationContext.ExitThread()
+    End Sub
+
     Private Sub ShowMainSTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowMainSTM.Click
         ' Before the first login there is no main window to show.
         If UserName Is Nothing Then Exit Sub

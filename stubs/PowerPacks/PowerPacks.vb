@@ -28,6 +28,19 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
             Dock = DockStyle.Fill
         End Sub
 
+        ''' <summary>
+        ''' The lines follow the form when it is scaled to its font.
+        ''' </summary>
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each Line As LineShape In Shapes.OfType(Of LineShape)()
+                Line.X1 = CInt(Line.X1 * factor.Width)
+                Line.X2 = CInt(Line.X2 * factor.Width)
+                Line.Y1 = CInt(Line.Y1 * factor.Height)
+                Line.Y2 = CInt(Line.Y2 * factor.Height)
+            Next
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             For Each Line As LineShape In Shapes.OfType(Of LineShape)()
