@@ -22,7 +22,8 @@ Public Class AddInfo
         PartyBox.Items.AddRange(New Object() {"群众", "共青团员", "中共预备党员", "中共党员", "民革党员", "民盟盟员", "民建会员", "民进会员", "农工党党员", "致公党党员", "九三学社社员", "台盟盟员", "无党派民主人士"})
         ' Each list stands over the text box it fills.
         For Each Pair As KeyValuePair(Of ComboBox, TextBox) In New Dictionary(Of ComboBox, TextBox) From {{SexBox, Sex}, {NationBox, Nation}, {PartyBox, Party}}
-            Pair.Key.Bounds = Pair.Value.Bounds
+            Pair.Key.Location = Pair.Value.Location
+            Pair.Key.Width = Pair.Value.Width
             Pair.Key.Tag = Pair.Value
             Pair.Key.TabIndex = Pair.Value.TabIndex
             Pair.Value.Visible = False
@@ -41,7 +42,7 @@ Public Class AddInfo
     ''' the attendance table.
     ''' </summary>
     Protected Overrides Function Store(ByVal Info() As String) As Boolean
-        If SchoolID.Text = Nothing Or StudentName.Text = Nothing Then
+        If Trim(SchoolID.Text) = Nothing Or Trim(StudentName.Text) = Nothing Then
             MsgBox("学号和姓名不能为空！")
             Return False
         End If

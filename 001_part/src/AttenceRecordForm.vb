@@ -17,6 +17,8 @@ Public Class AttenceRecordForm
 
             AR.SetPath(Path)
             Me.StudentListDataGridView.DataSource = AR.ReturnStudentIdAndName(DBS)
+            ' Mono sizes AllCells columns only as they are added, before the rows.
+            Me.StudentListDataGridView.AutoResizeColumns()
             XD = StudentListDataGridView.CurrentCell.RowIndex.ToString
 
         Catch ex As Exception
@@ -37,6 +39,7 @@ Public Class AttenceRecordForm
             ' Column 0 holds the ID used for the lookup; column 1 holds the name, used as the
             ' window title.
             .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, XD).Value.ToString)
+            .AttenceRecordDataGridView.AutoResizeColumns()
 
             .Text = Me.StudentListDataGridView.Item(1, XD).Value.ToString
             ' Works only because this form is an MDI container.
@@ -65,6 +68,7 @@ Public Class AttenceRecordForm
         Dim AD As New AttenceRecordDisplay
         With AD
             .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, XD).Value.ToString)
+            .AttenceRecordDataGridView.AutoResizeColumns()
             .Text = Me.StudentListDataGridView.Item(1, XD).Value.ToString
             .MdiParent = Me
             .Show()

@@ -53,7 +53,6 @@ Partial Class DisplayTable
         Me.Controls.Add(Me.ResultDataGridView)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Name = "DisplayTable"
-        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.ResultDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()

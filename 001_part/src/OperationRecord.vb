@@ -15,5 +15,7 @@ Public Class OperationRecord
         Dim BJ_Table As New DataTable
         ' The grid is read-only, so this binding only displays the records.
         Me.UsualDataGridView.DataSource = bjxgl.ReturnAll(BJ_Table)
+        ' Mono sizes AllCells columns only as they are added, before the rows.
+        Me.UsualDataGridView.AutoResizeColumns()
     End Sub
 End Class

@@ -86,6 +86,9 @@ Public Class StudentInformationLibrary
     End Sub
 
     Private Sub StudentInformationLibrary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The blank status label keeps 搜索 beside the search box; Mono measures blanks as nothing.
+        ToolStripStatusLabel1.AutoSize = False
+        ToolStripStatusLabel1.Width = Search.Width + 2
         ' Role 1 may not delete; every other role may.
         If StartForm.ReturnRole = 1 Then
             删除该学生信息ToolStripMenuItem.Enabled = False
@@ -106,7 +109,7 @@ Public Class StudentInformationLibrary
         Me.Text = "学生信息库—[共有学生" & S_count.ToString & "名]"
     End Sub
 
-    Private Sub StudentInformationDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StudentInformationDataGridView.CellContentDoubleClick
+    Private Sub StudentInformationDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StudentInformationDataGridView.CellDoubleClick
         ' Uses XD rather than e.RowIndex and opens the Display non-modally, so several can be open
         ' at once.
         Dim show As New Display
