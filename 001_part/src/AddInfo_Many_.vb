@@ -83,7 +83,8 @@ Public Class AddInfo_Many_
         Inport.Enabled = False
         Me.IsFileSelected.ForeColor = Color.Black
 
-        Me.Dispose()
+        ' Closing disposes the form (WithClosing); disposing it first leaves MainForm disabled
+        ' under Mono.
         Me.Close()
     End Sub
 
@@ -287,7 +288,8 @@ Public Class AddInfo_Many_
         End If
 
         Me.SelectExcelFile.Enabled = True
-        Me.Inport.Enabled = True
+        ' A finished import has cleared the file, so only a failed one can be started again.
+        Me.Inport.Enabled = ExcelFilePath IsNot Nothing
         Me.Inport.Text = "开始导入"
 
     End Sub
