@@ -23,11 +23,10 @@ Public Class AddInfo
         ' Each list stands over the text box it fills.
         For Each Pair As KeyValuePair(Of ComboBox, TextBox) In New Dictionary(Of ComboBox, TextBox) From {{SexBox, Sex}, {NationBox, Nation}, {PartyBox, Party}}
             Pair.Key.Location = Pair.Value.Location
-            Pair.Key.Width = Pair.Value.Width
+            Pair.Key.Width = Math.Max(Pair.Value.Width, Grade.Width)
             Pair.Key.Tag = Pair.Value
             Pair.Key.TabIndex = Pair.Value.TabIndex
             Pair.Value.Visible = False
-            Pair.Key.Width = Math.Max(Pair.Key.Width, Grade.Width)
             Controls.Add(Pair.Key)
             Pair.Key.BringToFront()
         Next
