@@ -88,10 +88,6 @@ Namespace Global.System.Data.OleDb
         Public Function ExecuteNonQuery() As Integer
             Return Inner.ExecuteNonQuery()
         End Function
-
-        Public Function ExecuteScalar() As Object
-            Return Inner.ExecuteScalar()
-        End Function
     End Class
 
     Friend Class OleDbDataAdapter
