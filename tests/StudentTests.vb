@@ -68,7 +68,7 @@ Public Class StudentTests
                                                                               Edit.Major.Text = "软件工程"
                                                                               Edit.SaveButton.PerformClick()
                                                                           End Sub)
-        Assert.Equal("软件工程", Students().Rows(1)("专业"))
+        Assert.Equal("软件工程", Library.StudentInformationDataGridView(8, 1).Value)
 
         Assert.Equal({"是否删除该学生信息？删除后将无法恢复！", "删除学生信息成功！"}, Answering(Sub() Library.删除该学生信息ToolStripMenuItem.PerformClick()))
         Assert.Equal("学生信息库—[共有学生1名]", Library.Text)

@@ -60,6 +60,7 @@ Partial Class AddAttenceRecord
         'RecordDate
         '
         Me.RecordDate.Location = New System.Drawing.Point(80, 53)
+        Me.RecordDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.RecordDate.Size = New System.Drawing.Size(170, 21)
         Me.RecordDate.Name = "RecordDate"
         Me.RecordDate.TabIndex = 3

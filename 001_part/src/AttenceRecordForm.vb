@@ -39,12 +39,13 @@ Public Class AttenceRecordForm
             ' Column 0 holds the ID used for the lookup; column 1 holds the name, used as the
             ' window title.
             .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, XD).Value.ToString)
-            .AttenceRecordDataGridView.AutoResizeColumns()
 
             .Text = Me.StudentListDataGridView.Item(1, XD).Value.ToString
             ' Works only because this form is an MDI container.
             .MdiParent = Me
             .Show()
+            ' Sized once shown: under Mono, showing the window resets the widths.
+            .AttenceRecordDataGridView.AutoResizeColumns()
         End With
 
     End Sub
@@ -68,10 +69,11 @@ Public Class AttenceRecordForm
         Dim AD As New AttenceRecordDisplay
         With AD
             .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, XD).Value.ToString)
-            .AttenceRecordDataGridView.AutoResizeColumns()
             .Text = Me.StudentListDataGridView.Item(1, XD).Value.ToString
             .MdiParent = Me
             .Show()
+            ' Sized once shown: under Mono, showing the window resets the widths.
+            .AttenceRecordDataGridView.AutoResizeColumns()
         End With
 
     End Sub

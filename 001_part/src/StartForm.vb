@@ -64,8 +64,8 @@ Public Class StartForm
     End Sub
 
     Private Sub ShowMainSTM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowMainSTM.Click
-        ' Before the first login there is no main window to show.
-        If UserName Is Nothing Then Exit Sub
+        ' While the login window shows, before the first login or after 切换用户, no one is logged in.
+        If LoginForm.Visible Then Exit Sub
         MainForm.Show()
         MainForm.WindowState = FormWindowState.Normal
         MainForm.Activate()

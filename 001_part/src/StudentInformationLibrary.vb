@@ -358,6 +358,12 @@ Public Class StudentInformationLibrary
                 Show.ChoicePhotoButton.Enabled = True
             End If
             Show.ShowDialog()
+            ' The list and count show the stored rows again, as after a delete; the edited row stays chosen.
+            Dim Row As Integer = XD
+            StudentInformationLibrary_Load(sender, e)
+            StudentInformationDataGridView.CurrentCell = StudentInformationDataGridView.Item(0, Row)
+            ' Mono sizes the columns of a shown grid before the rows arrive.
+            StudentInformationDataGridView.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
         Catch ex As Exception
         End Try
     End Sub

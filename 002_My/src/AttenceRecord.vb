@@ -11,11 +11,11 @@ Namespace AttenceRecord
         End Sub
 
         Public Sub CreatTable(ByVal ID As String)
-            Execute(ConStr(Path, "ActiveData_A.mdb"), "CREATE TABLE IF NOT EXISTS [" & Replace(ID, " ", "") & "] ([日期] TEXT, [类型] TEXT, [备注] TEXT)")
+            Execute(ConStr(Path, "ActiveData_A.mdb"), "CREATE TABLE [" & Replace(ID, " ", "") & "] ([日期] TEXT, [类型] TEXT, [备注] TEXT)")
         End Sub
 
         Public Sub DeleteTable(ByVal ID As String)
-            Execute(ConStr(Path, "ActiveData_A.mdb"), "DROP TABLE IF EXISTS [" & Replace(ID, " ", "") & "]")
+            Execute(ConStr(Path, "ActiveData_A.mdb"), "DROP TABLE [" & Replace(ID, " ", "") & "]")
         End Sub
 
         Public Sub AddRecord(ByVal ID As String, ByVal Day As Date, ByVal Kind As String, ByVal Note As String)

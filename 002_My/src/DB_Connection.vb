@@ -23,8 +23,8 @@ Namespace DB_Connection
         ''' row was added.
         ''' </summary>
         Public Function AddStudentInfo(ByVal Info() As String) As Boolean
-            Return Execute(ConStr(Path, "ActiveData_1.mdb"), "INSERT INTO [Student] SELECT @V1,@V2,@V3,@V4,@V5,@V6,@V7,@V8,@V9,@V10,@V11,@V12,@V13,@V14,@V15,@V16 " &
-                           "WHERE NOT EXISTS (SELECT * FROM [Student] WHERE 学号=@V1)", Info) = 1
+            If Fill(ConStr(Path, "ActiveData_1.mdb"), "SELECT 学号 FROM [Student] WHERE 学号=@V1", New DataTable, Info(0)).Rows.Count > 0 Then Return False
+            Return Execute(ConStr(Path, "ActiveData_1.mdb"), "INSERT INTO [Student] VALUES (@V1,@V2,@V3,@V4,@V5,@V6,@V7,@V8,@V9,@V10,@V11,@V12,@V13,@V14,@V15,@V16)", Info) = 1
         End Function
 
         ''' <summary>
