@@ -403,6 +403,7 @@ Public Class StudentInformationLibrary
                 DB1.ReturnAll(ds, dt)
                 ' Rebinding replaces the rows; XD changes only when SelectionChanged fires.
                 StudentInformationDataGridView.DataSource = ds.Tables(0)
+                StudentInformationDataGridView.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
                 S_count = dt.Rows.Count
                 Me.Text = "学生信息库—[共有学生" & S_count.ToString & "名]"
                 MsgBox("删除学生信息成功！")

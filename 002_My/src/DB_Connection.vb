@@ -1,7 +1,7 @@
 Namespace DB_Connection
     ''' <summary>
     ''' Reads and writes the [Student] table of D_Base\ActiveData_1.mdb under the program's folder.
-    ''' Info(0) to Info(15) are the 16 columns in table order, @V1 to @V16.
+    ''' Info(0) to Info(15) are the 16 columns in table order.
     ''' </summary>
     Public Class DB_Connection
         Private Path As String = Nothing
@@ -28,11 +28,13 @@ Namespace DB_Connection
         End Function
 
         ''' <summary>
-        ''' Writes the 16 values over the row whose 学号 is Info(0).
+        ''' Writes the 16 values over the row whose 学号 is Info(0); the values go in the order their
+        ''' placeholders stand, 学号 last.
         ''' </summary>
         Public Sub UpdateStudentInfo(ByVal Info() As String)
-            Execute(ConStr(Path, "ActiveData_1.mdb"), "UPDATE [Student] SET 姓名=@V2,性别=@V3,联系电话=@V4,民族=@V5,宿舍号=@V6,身份证号码=@V7,年级=@V8," &
-                    "专业=@V9,班级=@V10,政治面貌=@V11,家庭住址=@V12,邮编=@V13,家长姓名=@V14,家长联系方式=@V15,备注=@V16 WHERE 学号=@V1", Info)
+            Execute(ConStr(Path, "ActiveData_1.mdb"), "UPDATE [Student] SET 姓名=@V1,性别=@V2,联系电话=@V3,民族=@V4,宿舍号=@V5,身份证号码=@V6,年级=@V7," &
+                    "专业=@V8,班级=@V9,政治面貌=@V10,家庭住址=@V11,邮编=@V12,家长姓名=@V13,家长联系方式=@V14,备注=@V15 WHERE 学号=@V16",
+                    Info(1), Info(2), Info(3), Info(4), Info(5), Info(6), Info(7), Info(8), Info(9), Info(10), Info(11), Info(12), Info(13), Info(14), Info(15), Info(0))
         End Sub
 
         Public Sub DeleteStudentInfo(ByVal ID As String)

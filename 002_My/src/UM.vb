@@ -37,7 +37,7 @@ Namespace UM
         End Sub
 
         Public Sub UpdatePassword(ByVal Name As String, ByVal Password As String)
-            Execute(ConStr(Path, "ActiveData_1.mdb"), "UPDATE [Users] SET 密码=@V2 WHERE 用户名=@V1", Name, Password)
+            Execute(ConStr(Path, "ActiveData_1.mdb"), "UPDATE [Users] SET 密码=@V1 WHERE 用户名=@V2", Password, Name)
         End Sub
     End Class
 End Namespace

@@ -1,9 +1,10 @@
 ' Stand-in for System.Data.OleDb and the Jet engine, which Mono lacks: the calls the program makes
 ' run on an SQLite file through Mono.Data.Sqlite. The connection string's Data Source file is
 ' opened as that SQLite file; Provider and password are ignored. A missing file is made from the
-' .sql file of the same name beside it, when there is one.
+' .sql file of the same name beside it, when there is one. Values bind by position, as in OLE DB.
 Imports System.Data.Common
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -85,8 +86,19 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        ''' <summary>
+        ''' Names the n-th value added after the n-th placeholder in the text, whatever its own name.
+        ''' </summary>
+        Friend Function Bound() As SqliteCommand
+            Dim Marks As MatchCollection = Regex.Matches(CommandText, "@\w+")
+            For i As Integer = 0 To Math.Min(Marks.Count, Inner.Parameters.Count) - 1
+                Inner.Parameters(i).ParameterName = Marks(i).Value
+            Next
+            Return Inner
+        End Function
+
         Public Function ExecuteNonQuery() As Integer
-            Return Inner.ExecuteNonQuery()
+            Return Bound().ExecuteNonQuery()
         End Function
     End Class
 
@@ -105,10 +117,12 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Function Fill(ByVal DataSet As DataSet) As Integer
+            Command.Bound()
             Return Inner.Fill(DataSet)
         End Function
 
         Public Function Fill(ByVal DataTable As DataTable) As Integer
+            Command.Bound()
             Return Inner.Fill(DataTable)
         End Function
     End Class
