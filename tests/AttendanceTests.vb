@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' Adding attendance records through AddAttenceRecord and viewing them from AttenceRecordForm.
 ''' </summary>
@@ -6,6 +8,14 @@ Public Class AttendanceTests
     <Fact>
     Public Sub AddedRecordsShowInTheStudentsWindowOnly()
         Fresh()
+        ' With no students, neither the menu nor a double-click opens a window.
+        Dim Empty As New AttenceRecordForm
+        Empty.Show()
+        Empty.查看该生考勤信息ToolStripMenuItem.PerformClick()
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Empty.StudentListDataGridView, {EventArgs.Empty})
+        Assert.Empty(Empty.MdiChildren)
+        Empty.Close()
+
         Seed("2012001", "张三", "男", "2012")
         Seed("2012002", "李四", "男", "2012")
         Dim Add As New AddAttenceRecord

@@ -31,6 +31,12 @@ Public Class ExcelTests
         Assert.Equal({"从Excel导入学生信息成功！共添加学生2人"}, Answering(Sub() Form.Inport.PerformClick()))
         Assert.False(Form.Inport.Enabled)
         Assert.Equal({"准备就绪，等待导入数据", "导入学生信息-张三(2012001)", "导入学生信息-王五(2012003)", "从Excel导入学生信息成功！共添加学生2人"}, Form.InportExcelList.Items.Cast(Of String))
+        ' A file that is no workbook ends in the import's own failure.
+        File.WriteAllText(Xls, "")
+        GetType(AddInfo_Many_).GetField("ExcelFilePath", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Form, Xls)
+        Form.Inport.Enabled = True
+        Assert.Single(Answering(Sub() Form.Inport.PerformClick()))
+        Assert.Equal("文件导入失败！", Form.IsFileSelected.Text)
         Form.Close()
 
         Dim Students As New DataTable

@@ -106,17 +106,17 @@ Public Class AddInfo_Many_
 
         Dim xlsApp As Excel.Application '启动Excel进程
         xlsApp = CreateObject("Excel.Application")
-        Dim xlsBook As Excel.Workbook = xlsApp.Workbooks.Open(ExcelFilePath)
-        xlsApp.Visible = False
-        Dim xlsSheet As Excel.Worksheet = xlsBook.Worksheets.Item(1)
-
-        ' Row 1 is taken as the header. With 51 used rows, rows 2 to 51 are imported and the
-        ' progress bar runs from 2 to 51.
-        Dim sheetRows As Integer = xlsApp.Sheets(1).UsedRange.Rows.Count
-        Me.InportProgress.Maximum = sheetRows
-        Me.InportProgress.Minimum = 2
-
         Try
+            Dim xlsBook As Excel.Workbook = xlsApp.Workbooks.Open(ExcelFilePath)
+            xlsApp.Visible = False
+            Dim xlsSheet As Excel.Worksheet = xlsBook.Worksheets.Item(1)
+
+            ' Row 1 is taken as the header. With 51 used rows, rows 2 to 51 are imported and the
+            ' progress bar runs from 2 to 51.
+            Dim sheetRows As Integer = xlsApp.Sheets(1).UsedRange.Rows.Count
+            Me.InportProgress.Maximum = sheetRows
+            Me.InportProgress.Minimum = 2
+
             For i As Integer = 2 To sheetRows
                 ' Column A holds the student number, and it is checked against Student before
                 ' anything is read. If the cell is empty, .ToString throws here, so the outer
@@ -259,6 +259,8 @@ Public Class AddInfo_Many_
             Me.IsFileSelected.Text = "文件导入成功"
 
         Catch ex As Exception
+            cn.Close()
+            xlsApp.Quit()
             Me.IsFileSelected.Text = "文件导入失败！"
             Me.IsFileSelected.ForeColor = Color.Red
 

@@ -15,6 +15,7 @@ Public Class AttenceRecordDisplay
                     My.Computer.FileSystem.RenameFile(StartForm.ReturnPath() + "\AttendanceExcel\Example.xls", strName)
                 Catch ex As Exception
                     MsgBox(ex.ToString)
+                    Exit Sub
                 End Try
                 AttenceRecordForm.WindowState = FormWindowState.Minimized
                 Form.CheckForIllegalCrossThreadCalls = False ''检测是否跨线跳跃
@@ -43,7 +44,7 @@ Public Class AttenceRecordDisplay
                 Next
                 ' Keeps Excel from prompting during the save.
                 ExcelApp.Application.DisplayAlerts = False
-                ExcelApp.SaveWorkspace()
+                ExcelApp.ActiveWorkbook.Save()
             Catch ex As Exception
                 MsgBox(ex.ToString())
             End Try

@@ -30,6 +30,8 @@ Public Class AttenceRecordForm
     '双击学生列表,查询学生考勤信息
     Private Sub StudentListDataGridView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StudentListDataGridView.DoubleClick
 
+        ' An empty list has no student to open.
+        If StudentListDataGridView.RowCount = 0 Then Exit Sub
         Dim AR As New AttenceRecord.AttenceRecord
         Dim Path As String = StartForm.ReturnPath
         AR.SetPath(Path)
@@ -62,6 +64,7 @@ Public Class AttenceRecordForm
 
     Private Sub 查看该生考勤信息ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 查看该生考勤信息ToolStripMenuItem.Click
 
+        If StudentListDataGridView.RowCount = 0 Then Exit Sub
         Dim AR As New AttenceRecord.AttenceRecord
         Dim Path As String = StartForm.ReturnPath
         AR.SetPath(Path)

@@ -54,6 +54,7 @@ Public Class MainForm
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
@@ -68,6 +69,7 @@ Public Class MainForm
             AttenceRecordForm.Show()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 
@@ -114,6 +116,7 @@ Public Class MainForm
         Try
             KillExcelProcess.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
 

@@ -116,8 +116,8 @@ Public Class StudentInformationLibrary
         Dim Photo As New F_Photo.FindPhoto
         ' A path result equal to Nothing means no photo is loaded.
         If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value) <> Nothing Then
-            ' Image.FromFile keeps the photo file open until the image is disposed.
-            show.StudentPhoto.Image = Image.FromFile(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))
+            ' Read from a copy in memory, so the photo file is not held open.
+            show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))))
         End If
         ' Each field sits in its own Try so one unreadable cell leaves only that box at its
         ' default. Value is converted to String implicitly, so a DBNull cell throws here and is
@@ -207,7 +207,7 @@ Public Class StudentInformationLibrary
             Dim show As New Display
             Dim Photo As New F_Photo.FindPhoto
             If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value) <> Nothing Then
-                show.StudentPhoto.Image = Image.FromFile(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))
+                show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))))
             End If
             ' Name, number and sex have no inner Try, so a failure there aborts the whole display
             ' and shows the exception text. Later fields fail one by one and silently.
@@ -275,12 +275,12 @@ Public Class StudentInformationLibrary
     End Sub
 
     Private Sub 编辑选中学生信息ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 编辑选中学生信息ToolStripMenuItem.Click
-        ' Any exception in this handler is swallowed without a message.
+        ' Any exception in this handler is shown, as in the details handler.
         Try
             Dim Show As New EditStudentInformation
             Dim Photo As New F_Photo.FindPhoto
             If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value) <> Nothing Then
-                Show.StudentPhoto.Image = Image.FromFile(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))
+                Show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))))
             End If
             With Show
                 Try
@@ -365,6 +365,7 @@ Public Class StudentInformationLibrary
             ' Mono sizes the columns of a shown grid before the rows arrive.
             StudentInformationDataGridView.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 

@@ -1,7 +1,6 @@
 ' Stand-in for Microsoft.Office.Interop.Excel: Excel itself is a host program that this machine
 ' lacks. Only what the import (AddInfo_Many_) and the export (AttenceRecordDisplay) call, working on
-' the real .xls files through NPOI's HSSF. Having no window, SaveWorkspace writes each open workbook
-' back to its file.
+' the real .xls files through NPOI's HSSF.
 Imports System.IO
 Imports System.Runtime.InteropServices
 Imports NPOI.HSSF.UserModel
@@ -35,13 +34,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Sub SaveWorkspace()
-            For Each Book As Workbook In Workbooks
-                Using Stream As New FileStream(Book.FullName, FileMode.Create)
-                    Book.File.Write(Stream)
-                End Using
-            Next
-        End Sub
+        Public ReadOnly Property ActiveWorkbook() As Workbook
+            Get
+                Return Workbooks.Last
+            End Get
+        End Property
 
         Public Sub Quit()
             Workbooks.Clear()
@@ -66,6 +63,12 @@ Namespace Global.Microsoft.Office.Interop.Excel
     Friend Class Workbook
         Public FullName As String
         Public File As HSSFWorkbook
+
+        Public Sub Save()
+            Using Stream As New FileStream(FullName, FileMode.Create)
+                File.Write(Stream)
+            End Using
+        End Sub
 
         Public ReadOnly Property Worksheets() As Sheets
             Get
