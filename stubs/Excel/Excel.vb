@@ -23,13 +23,13 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         Public ReadOnly Property Sheets() As Sheets
             Get
-                Return Workbooks.Last.Worksheets
+                Return ActiveWorkbook.Worksheets
             End Get
         End Property
 
         Public ReadOnly Property Cells() As Range
             Get
-                Dim Book As Workbook = Workbooks.Last
+                Dim Book As Workbook = ActiveWorkbook
                 Return New Range(Me, Book.File.GetSheetAt(Book.File.ActiveSheetIndex), 0, 0, 65535, 255)
             End Get
         End Property
