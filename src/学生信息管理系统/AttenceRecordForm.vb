@@ -4,11 +4,12 @@ Public Class AttenceRecordForm
     ''' Row index of the student the view actions open, kept current by selection changes and the
     ''' search box; 0 until a row is chosen.
     ''' </summary>
-    Dim XD As Integer = 0
+    Dim SelectedRow As Integer = 0
 
-    Private Sub AttenceRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AttenceRecordForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' An empty list leaves CurrentCell as Nothing; the exception is swallowed and XD stays 0.
+        ' An empty list leaves CurrentCell as Nothing; the exception is swallowed and SelectedRow
+        ' stays 0.
         Try
 
             Dim DBS As New DataTable
@@ -19,7 +20,7 @@ Public Class AttenceRecordForm
             Me.StudentListDataGridView.DataSource = AR.ReturnStudentIdAndName(DBS)
             ' Mono sizes AllCells columns only as they are added, before the rows.
             Me.StudentListDataGridView.AutoResizeColumns()
-            XD = StudentListDataGridView.CurrentCell.RowIndex.ToString
+            SelectedRow = StudentListDataGridView.CurrentCell.RowIndex.ToString
 
         Catch ex As Exception
 
@@ -40,9 +41,9 @@ Public Class AttenceRecordForm
         With AD
             ' Column 0 holds the ID used for the lookup; column 1 holds the name, used as the
             ' window title.
-            .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, XD).Value.ToString)
+            .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, SelectedRow).Value.ToString)
 
-            .Text = Me.StudentListDataGridView.Item(1, XD).Value.ToString
+            .Text = Me.StudentListDataGridView.Item(1, SelectedRow).Value.ToString
             ' Works only because this form is an MDI container.
             .MdiParent = Me
             .Show()
@@ -58,7 +59,7 @@ Public Class AttenceRecordForm
         Dim Path As String = StartForm.ReturnPath
         AR.SetPath(Path)
 
-        XD = StudentListDataGridView.CurrentCell.RowIndex.ToString
+        SelectedRow = StudentListDataGridView.CurrentCell.RowIndex.ToString
 
     End Sub
 
@@ -71,8 +72,8 @@ Public Class AttenceRecordForm
 
         Dim AD As New AttenceRecordDisplay
         With AD
-            .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, XD).Value.ToString)
-            .Text = Me.StudentListDataGridView.Item(1, XD).Value.ToString
+            .AttenceRecordDataGridView.DataSource = AR.ReturnSelectStudentRecord(Me.StudentListDataGridView.Item(0, SelectedRow).Value.ToString)
+            .Text = Me.StudentListDataGridView.Item(1, SelectedRow).Value.ToString
             .MdiParent = Me
             .Show()
             ' Sized once shown: under Mono, showing the window resets the widths.
@@ -96,7 +97,7 @@ Public Class AttenceRecordForm
                 If String.Compare(Search.Text, Replace(StudentListDataGridView.Item(0, i).Value.ToString, " ", "")) = 0 Or _
                 String.Compare(Search.Text, Replace(StudentListDataGridView.Item(1, i).Value.ToString, " ", "")) = 0 Then
                     Me.StudentListDataGridView.Rows(i).Selected = True
-                    Me.XD = i
+                    Me.SelectedRow = i
                     Me.StudentListDataGridView.FirstDisplayedScrollingRowIndex = i
                     Exit For
                 End If

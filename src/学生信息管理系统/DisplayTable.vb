@@ -6,7 +6,7 @@ Public Class DisplayTable
     ''' <summary>
     ''' Shows how many students the result holds.
     ''' </summary>
-    Friend Sub GG(ByVal dt As DataTable)
+    Friend Sub ShowCount(ByVal dt As DataTable)
         CountLabel.Text = "共有" & dt.Rows.Count & "名学生符合条件"
     End Sub
 End Class

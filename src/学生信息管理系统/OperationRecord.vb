@@ -8,13 +8,13 @@ Public Class OperationRecord
     Dim Way As Int32 = 1  '统计方式：1按天 2按月 3按年
 
     Private Sub OperationRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim bjxgl As New Operation.OperationRecord
-        Dim BJ_Source As String = CStr(StartForm.ReturnPath)
+        Dim Record As New Operation.OperationRecord
+        Dim Path As String = CStr(StartForm.ReturnPath)
         ' Set the path from the start form before reading any records.
-        bjxgl.SetPath(BJ_Source)
-        Dim BJ_Table As New DataTable
+        Record.SetPath(Path)
+        Dim Table As New DataTable
         ' The grid is read-only, so this binding only displays the records.
-        Me.UsualDataGridView.DataSource = bjxgl.ReturnAll(BJ_Table)
+        Me.UsualDataGridView.DataSource = Record.ReturnAll(Table)
         ' Mono sizes AllCells columns only as they are added, before the rows.
         Me.UsualDataGridView.AutoResizeColumns()
     End Sub

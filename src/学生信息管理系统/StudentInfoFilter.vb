@@ -66,7 +66,7 @@ Public Class StudentInfoFilter
 
     End Sub
 
-    Private Sub BirthPlace_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dormitory.LostFocus
+    Private Sub Dormitory_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dormitory.LostFocus
         ' An empty string equals Nothing here. A cleared box goes back to "不限" and is not searched
         ' as an empty value.
         If Dormitory.Text = Nothing Then
@@ -106,7 +106,7 @@ Public Class StudentInfoFilter
         Else
             T.ResultDataGridView.DataSource = DT
             T.MdiParent = Me
-            T.GG(DT)
+            T.ShowCount(DT)
             T.Show()
         End If
 

@@ -14,7 +14,7 @@ Public Class StudentInformationLibrary
     ''' Grid row index that the show, edit and delete actions all act on. It is set by
     ''' SelectionChanged and by a search hit, not by the clicked cell's event arguments.
     ''' </summary>
-    Dim XD As Integer = 0
+    Dim SelectedRow As Integer = 0
     Dim S_count As Integer = 0
     Dim OperationRecord As New Operation.OperationRecord
     ''' <summary>
@@ -24,7 +24,7 @@ Public Class StudentInformationLibrary
     Dim AR As New AttenceRecord.AttenceRecord
     Dim APath As String = StartForm.ReturnPath
 
-    Private Sub TextBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Search.MouseClick
+    Private Sub Search_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Search.MouseClick
         ' Clears the grey placeholder on every click, including text the user already typed.
         Search.Text = Nothing
         Search.ForeColor = Color.Black
@@ -50,8 +50,8 @@ Public Class StudentInformationLibrary
                 If String.Compare(Search.Text, Replace(StudentInformationDataGridView.Item(0, i).Value.ToString, " ", "")) = 0 Or String.Compare(Search.Text, Replace(StudentInformationDataGridView.Item(1, i).Value.ToString, " ", "")) = 0 Then
                     Dim Show As New Display
                     StudentInformationDataGridView.Rows(i).Selected = True
-                    ' Sets XD so the context menu then acts on the found row.
-                    XD = StudentInformationDataGridView.Rows(i).Index
+                    ' Sets SelectedRow so the context menu then acts on the found row.
+                    SelectedRow = StudentInformationDataGridView.Rows(i).Index
                     StudentInformationDataGridView.FirstDisplayedScrollingRowIndex = i
 
 
@@ -109,85 +109,85 @@ Public Class StudentInformationLibrary
         Me.Text = "学生信息库—[共有学生" & S_count.ToString & "名]"
     End Sub
 
-    Private Sub StudentInformationDataGridView_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StudentInformationDataGridView.CellDoubleClick
-        ' Uses XD rather than e.RowIndex and opens the Display non-modally, so several can be open
-        ' at once.
+    Private Sub StudentInformationDataGridView_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StudentInformationDataGridView.CellDoubleClick
+        ' Uses SelectedRow rather than e.RowIndex and opens the Display non-modally, so several can
+        ' be open at once.
         Dim show As New Display
         Dim Photo As New F_Photo.FindPhoto
         ' A path result equal to Nothing means no photo is loaded.
-        If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value) <> Nothing Then
+        If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, SelectedRow).Value) <> Nothing Then
             ' Read from a copy in memory, so the photo file is not held open.
-            show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))))
+            show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, SelectedRow).Value))))
         End If
         ' Each field sits in its own Try so one unreadable cell leaves only that box at its
         ' default. Value is converted to String implicitly, so a DBNull cell throws here and is
         ' skipped.
         Try
-            show.Text = StudentInformationDataGridView.Item(1, XD).Value
+            show.Text = StudentInformationDataGridView.Item(1, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.SchoolID.Text = StudentInformationDataGridView.Item(0, XD).Value
+            show.SchoolID.Text = StudentInformationDataGridView.Item(0, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.StudentName.Text = StudentInformationDataGridView.Item(1, XD).Value
+            show.StudentName.Text = StudentInformationDataGridView.Item(1, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Sex.Text = StudentInformationDataGridView.Item(2, XD).Value
+            show.Sex.Text = StudentInformationDataGridView.Item(2, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.PhoneNumber.Text = StudentInformationDataGridView.Item(3, XD).Value
+            show.PhoneNumber.Text = StudentInformationDataGridView.Item(3, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Nation.Text = StudentInformationDataGridView.Item(4, XD).Value
+            show.Nation.Text = StudentInformationDataGridView.Item(4, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Dormitory.Text = StudentInformationDataGridView.Item(5, XD).Value
+            show.Dormitory.Text = StudentInformationDataGridView.Item(5, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.PersonalID.Text = StudentInformationDataGridView.Item(6, XD).Value
+            show.PersonalID.Text = StudentInformationDataGridView.Item(6, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Grade.Text = StudentInformationDataGridView.Item(7, XD).Value
+            show.Grade.Text = StudentInformationDataGridView.Item(7, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Major.Text = StudentInformationDataGridView.Item(8, XD).Value
+            show.Major.Text = StudentInformationDataGridView.Item(8, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.InClass.Text = StudentInformationDataGridView.Item(9, XD).Value
+            show.InClass.Text = StudentInformationDataGridView.Item(9, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Party.Text = StudentInformationDataGridView.Item(10, XD).Value
+            show.Party.Text = StudentInformationDataGridView.Item(10, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.HomeAddress.Text = StudentInformationDataGridView.Item(11, XD).Value
+            show.HomeAddress.Text = StudentInformationDataGridView.Item(11, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.PostNumber.Text = StudentInformationDataGridView.Item(12, XD).Value
+            show.PostNumber.Text = StudentInformationDataGridView.Item(12, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.FNumber.Text = StudentInformationDataGridView.Item(13, XD).Value
+            show.FNumber.Text = StudentInformationDataGridView.Item(13, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.MNumber.Text = StudentInformationDataGridView.Item(14, XD).Value
+            show.MNumber.Text = StudentInformationDataGridView.Item(14, SelectedRow).Value
         Catch ex As Exception
         End Try
         Try
-            show.Tips.Text = StudentInformationDataGridView.Item(15, XD).Value
+            show.Tips.Text = StudentInformationDataGridView.Item(15, SelectedRow).Value
         Catch ex As Exception
         End Try
         show.Show()
@@ -196,8 +196,8 @@ Public Class StudentInformationLibrary
     Private Sub StudentInformationDataGridView_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StudentInformationDataGridView.SelectionChanged
         Try
             ' CurrentCell is Nothing while the grid has no current cell, such as with no rows. The
-            ' Try then leaves XD at its previous value.
-            XD = StudentInformationDataGridView.CurrentCell.RowIndex.ToString
+            ' Try then leaves SelectedRow at its previous value.
+            SelectedRow = StudentInformationDataGridView.CurrentCell.RowIndex.ToString
         Catch ex As Exception
         End Try
     End Sub
@@ -206,65 +206,65 @@ Public Class StudentInformationLibrary
         Try
             Dim show As New Display
             Dim Photo As New F_Photo.FindPhoto
-            If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value) <> Nothing Then
-                show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))))
+            If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, SelectedRow).Value) <> Nothing Then
+                show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, SelectedRow).Value))))
             End If
             ' Name, number and sex have no inner Try, so a failure there aborts the whole display
             ' and shows the exception text. Later fields fail one by one and silently.
-            show.Text = StudentInformationDataGridView.Item(1, XD).Value.ToString
-            show.SchoolID.Text = StudentInformationDataGridView.Item(0, XD).Value.ToString
-            show.StudentName.Text = StudentInformationDataGridView.Item(1, XD).Value.ToString
-            show.Sex.Text = StudentInformationDataGridView.Item(2, XD).Value.ToString
+            show.Text = StudentInformationDataGridView.Item(1, SelectedRow).Value.ToString
+            show.SchoolID.Text = StudentInformationDataGridView.Item(0, SelectedRow).Value.ToString
+            show.StudentName.Text = StudentInformationDataGridView.Item(1, SelectedRow).Value.ToString
+            show.Sex.Text = StudentInformationDataGridView.Item(2, SelectedRow).Value.ToString
             Try
-                show.PhoneNumber.Text = StudentInformationDataGridView.Item(3, XD).Value.ToString
+                show.PhoneNumber.Text = StudentInformationDataGridView.Item(3, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.Nation.Text = StudentInformationDataGridView.Item(4, XD).Value.ToString
+                show.Nation.Text = StudentInformationDataGridView.Item(4, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.Dormitory.Text = StudentInformationDataGridView.Item(5, XD).Value.ToString
+                show.Dormitory.Text = StudentInformationDataGridView.Item(5, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.PersonalID.Text = StudentInformationDataGridView.Item(6, XD).Value.ToString
+                show.PersonalID.Text = StudentInformationDataGridView.Item(6, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.Grade.Text = StudentInformationDataGridView.Item(7, XD).Value.ToString
+                show.Grade.Text = StudentInformationDataGridView.Item(7, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.Major.Text = StudentInformationDataGridView.Item(8, XD).Value.ToString
+                show.Major.Text = StudentInformationDataGridView.Item(8, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.InClass.Text = StudentInformationDataGridView.Item(9, XD).Value.ToString
+                show.InClass.Text = StudentInformationDataGridView.Item(9, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.Party.Text = StudentInformationDataGridView.Item(10, XD).Value.ToString
+                show.Party.Text = StudentInformationDataGridView.Item(10, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.HomeAddress.Text = StudentInformationDataGridView.Item(11, XD).Value.ToString
+                show.HomeAddress.Text = StudentInformationDataGridView.Item(11, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.PostNumber.Text = StudentInformationDataGridView.Item(12, XD).Value.ToString
+                show.PostNumber.Text = StudentInformationDataGridView.Item(12, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.FNumber.Text = StudentInformationDataGridView.Item(13, XD).Value.ToString
+                show.FNumber.Text = StudentInformationDataGridView.Item(13, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.MNumber.Text = StudentInformationDataGridView.Item(14, XD).Value.ToString
+                show.MNumber.Text = StudentInformationDataGridView.Item(14, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
             Try
-                show.Tips.Text = StudentInformationDataGridView.Item(15, XD).Value.ToString
+                show.Tips.Text = StudentInformationDataGridView.Item(15, SelectedRow).Value.ToString
             Catch ex As Exception
             End Try
 
@@ -279,76 +279,76 @@ Public Class StudentInformationLibrary
         Try
             Dim Show As New EditStudentInformation
             Dim Photo As New F_Photo.FindPhoto
-            If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value) <> Nothing Then
-                Show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, XD).Value))))
+            If Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, SelectedRow).Value) <> Nothing Then
+                Show.StudentPhoto.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Photo.FindStudentPhoto(StudentInformationDataGridView.Item(0, SelectedRow).Value))))
             End If
             With Show
                 Try
-                    .Text = StudentInformationDataGridView.Item(1, XD).Value
+                    .Text = StudentInformationDataGridView.Item(1, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .SchoolID.Text = StudentInformationDataGridView.Item(0, XD).Value
+                .SchoolID.Text = StudentInformationDataGridView.Item(0, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .StudentName.Text = StudentInformationDataGridView.Item(1, XD).Value
+                .StudentName.Text = StudentInformationDataGridView.Item(1, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Sex.Text = StudentInformationDataGridView.Item(2, XD).Value
+                .Sex.Text = StudentInformationDataGridView.Item(2, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .PhoneNumber.Text = StudentInformationDataGridView.Item(3, XD).Value
+                .PhoneNumber.Text = StudentInformationDataGridView.Item(3, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Nation.Text = StudentInformationDataGridView.Item(4, XD).Value
+                .Nation.Text = StudentInformationDataGridView.Item(4, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Dormitory.Text = StudentInformationDataGridView.Item(5, XD).Value
+                .Dormitory.Text = StudentInformationDataGridView.Item(5, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .PersonalID.Text = StudentInformationDataGridView.Item(6, XD).Value
+                .PersonalID.Text = StudentInformationDataGridView.Item(6, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Grade.Text = StudentInformationDataGridView.Item(7, XD).Value
+                .Grade.Text = StudentInformationDataGridView.Item(7, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Major.Text = StudentInformationDataGridView.Item(8, XD).Value
+                .Major.Text = StudentInformationDataGridView.Item(8, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .InClass.Text = StudentInformationDataGridView.Item(9, XD).Value
+                .InClass.Text = StudentInformationDataGridView.Item(9, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Party.Text = StudentInformationDataGridView.Item(10, XD).Value
+                .Party.Text = StudentInformationDataGridView.Item(10, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .HomeAddress.Text = StudentInformationDataGridView.Item(11, XD).Value
+                .HomeAddress.Text = StudentInformationDataGridView.Item(11, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .PostNumber.Text = StudentInformationDataGridView.Item(12, XD).Value
+                .PostNumber.Text = StudentInformationDataGridView.Item(12, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .FNumber.Text = StudentInformationDataGridView.Item(13, XD).Value
+                .FNumber.Text = StudentInformationDataGridView.Item(13, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .MNumber.Text = StudentInformationDataGridView.Item(14, XD).Value
+                .MNumber.Text = StudentInformationDataGridView.Item(14, SelectedRow).Value
                 Catch ex As Exception
                 End Try
                 Try
-                .Tips.Text = StudentInformationDataGridView.Item(15, XD).Value
+                .Tips.Text = StudentInformationDataGridView.Item(15, SelectedRow).Value
                 Catch ex As Exception
                 End Try
 
@@ -359,7 +359,7 @@ Public Class StudentInformationLibrary
             End If
             Show.ShowDialog()
             ' The list and count show the stored rows again, as after a delete; the edited row stays chosen.
-            Dim Row As Integer = XD
+            Dim Row As Integer = SelectedRow
             StudentInformationLibrary_Load(sender, e)
             StudentInformationDataGridView.CurrentCell = StudentInformationDataGridView.Item(0, Row)
             ' Mono sizes the columns of a shown grid before the rows arrive.
@@ -372,37 +372,38 @@ Public Class StudentInformationLibrary
     Private Sub 删除该学生信息ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除该学生信息ToolStripMenuItem.Click
         Try
             If MsgBox("是否删除该学生信息？删除后将无法恢复！", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                If Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".jpg") Or _
-                Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".JPG") Or _
-                Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".bmp") Or _
-                Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".BMP") Then
+                If Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".jpg") Or _
+                Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".JPG") Or _
+                Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".bmp") Or _
+                Not File.Exists(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".BMP") Then
                     ' Photos live under S_Photo as the student number with .jpg, .JPG, .bmp or
                     ' .BMP. File.Delete raises no error for an absent file, so all four names are
                     ' tried.
-                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".jpg")
-                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".JPG")
-                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".bmp")
-                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, XD).Value + ".BMP")
+                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".jpg")
+                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".JPG")
+                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".bmp")
+                    File.Delete(StartForm.ReturnPath + "\S_Photo\" + StudentInformationDataGridView.Item(0, SelectedRow).Value + ".BMP")
                 End If
                 AR.SetPath(APath)
                 ' Attendance records are removed by student number.
-                AR.DeleteTable(StudentInformationDataGridView.Item(0, XD).Value)
+                AR.DeleteTable(StudentInformationDataGridView.Item(0, SelectedRow).Value)
                 OperationRecord.SetPath(OPath)
                 ' Logged only when ReturnCheckDel is 1. The entry reads 删除学生信息-<name>(<number>)
                 ' with the current user from MainForm.
                 If StartForm.ReturnCheckDel = 1 Then
                     ' Logging runs before DeleteStudentInfo and the reload because name and number
-                    ' are read from grid row XD. After rebinding, XD may point to another student.
-                    OperationRecord.AddRecord(Date.Now, "删除学生信息-" + StudentInformationDataGridView.Item(1, XD).Value.ToString + "(" + StudentInformationDataGridView.Item(0, XD).Value.ToString + ")", MainForm.User.Text)
+                    ' are read from grid row SelectedRow. After rebinding, SelectedRow may point to
+                    ' another student.
+                    OperationRecord.AddRecord(Date.Now, "删除学生信息-" + StudentInformationDataGridView.Item(1, SelectedRow).Value.ToString + "(" + StudentInformationDataGridView.Item(0, SelectedRow).Value.ToString + ")", MainForm.User.Text)
                 End If
                 Dim DB1 As New DB_Connection.DB_Connection
                 Dim DBPath As String = StartForm.ReturnPath
                 DB1.SetPath(DBPath)
-                DB1.DeleteStudentInfo(StudentInformationDataGridView.Item(0, XD).Value)
+                DB1.DeleteStudentInfo(StudentInformationDataGridView.Item(0, SelectedRow).Value)
                 Dim ds As New DataSet
                 Dim dt As New DataTable
                 DB1.ReturnAll(ds, dt)
-                ' Rebinding replaces the rows; XD changes only when SelectionChanged fires.
+                ' Rebinding replaces the rows; SelectedRow changes only when SelectionChanged fires.
                 StudentInformationDataGridView.DataSource = ds.Tables(0)
                 StudentInformationDataGridView.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
                 S_count = dt.Rows.Count
