@@ -20,7 +20,7 @@ Public Class AttenceRecordForm
             Me.StudentListDataGridView.DataSource = AR.ReturnStudentIdAndName(DBS)
             ' Mono sizes AllCells columns only as they are added, before the rows.
             Me.StudentListDataGridView.AutoResizeColumns()
-            SelectedRow = StudentListDataGridView.CurrentCell.RowIndex.ToString
+            SelectedRow = StudentListDataGridView.CurrentCell.RowIndex
 
         Catch ex As Exception
 
@@ -55,11 +55,7 @@ Public Class AttenceRecordForm
 
     Private Sub StudentListDataGridView_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StudentListDataGridView.SelectionChanged
 
-        Dim AR As New AttenceRecord.AttenceRecord
-        Dim Path As String = StartForm.ReturnPath
-        AR.SetPath(Path)
-
-        SelectedRow = StudentListDataGridView.CurrentCell.RowIndex.ToString
+        SelectedRow = StudentListDataGridView.CurrentCell.RowIndex
 
     End Sub
 

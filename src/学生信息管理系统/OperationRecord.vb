@@ -9,7 +9,7 @@ Public Class OperationRecord
 
     Private Sub OperationRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Record As New Operation.OperationRecord
-        Dim Path As String = CStr(StartForm.ReturnPath)
+        Dim Path As String = StartForm.ReturnPath
         ' Set the path from the start form before reading any records.
         Record.SetPath(Path)
         Dim Table As New DataTable

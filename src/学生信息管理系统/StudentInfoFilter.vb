@@ -19,44 +19,44 @@ Public Class StudentInfoFilter
         Else
             ' Sex is checked first, so it never needs the AND branch. Doubling single quotes keeps
             ' a quote in the value inside the SQL string literal.
-            sql.Append("WHERE [性别]='").Append(All(0).ToString.Replace("'", "''") + "'")
+            sql.Append("WHERE [性别]='").Append(All(0).Replace("'", "''") + "'")
         End If
         If String.Compare(All(1), "不限") = 0 Then
         Else
             ' The builder still equals the bare query only while no condition has been added.
             If String.Compare(sql.ToString, "SELECT * FROM [Student] ") = 0 Then
-                sql.Append(" WHERE [民族]='").Append(All(1).ToString.Replace("'", "''") + "'")
+                sql.Append(" WHERE [民族]='").Append(All(1).Replace("'", "''") + "'")
             Else
-                sql.Append(" AND [民族]='").Append(All(1).ToString.Replace("'", "''") + "'")
+                sql.Append(" AND [民族]='").Append(All(1).Replace("'", "''") + "'")
             End If
         End If
         If String.Compare(All(2), "不限") <> 0 Then
             If String.Compare(sql.ToString, "SELECT * FROM [Student] ") = 0 Then
-                sql.Append(" WHERE [宿舍号]='").Append(All(2).ToString.Replace("'", "''") + "'")
+                sql.Append(" WHERE [宿舍号]='").Append(All(2).Replace("'", "''") + "'")
             Else
-                sql.Append(" AND [宿舍号]='").Append(All(2).ToString.Replace("'", "''") + "'")
+                sql.Append(" AND [宿舍号]='").Append(All(2).Replace("'", "''") + "'")
             End If
         End If
         If String.Compare(All(3), "不限") <> 0 Then
             If String.Compare(sql.ToString, "SELECT * FROM [Student] ") = 0 Then
-                sql.Append(" WHERE [年级]='").Append(All(3).ToString.Replace("'", "''") + "'")
+                sql.Append(" WHERE [年级]='").Append(All(3).Replace("'", "''") + "'")
             Else
-                sql.Append(" AND [年级]='").Append(All(3).ToString.Replace("'", "''") + "'")
+                sql.Append(" AND [年级]='").Append(All(3).Replace("'", "''") + "'")
             End If
         End If
-        If String.Compare(All(4).ToString, "不限".ToString) <> 0 Then
+        If String.Compare(All(4), "不限") <> 0 Then
             If String.Compare(sql.ToString, "SELECT * FROM [Student] ") = 0 Then
-                sql.Append(" WHERE [班级]='").Append(All(4).ToString.Replace("'", "''") + "'")
+                sql.Append(" WHERE [班级]='").Append(All(4).Replace("'", "''") + "'")
             Else
-                sql.Append(" AND [班级]='").Append(All(4).ToString.Replace("'", "''") + "'")
+                sql.Append(" AND [班级]='").Append(All(4).Replace("'", "''") + "'")
             End If
         End If
         If String.Compare(All(5), "不限") = 0 Then
         Else
             If String.Compare(sql.ToString, "SELECT * FROM [Student] ") = 0 Then
-                sql.Append(" WHERE [政治面貌]='").Append(All(5).ToString.Replace("'", "''") + "'")
+                sql.Append(" WHERE [政治面貌]='").Append(All(5).Replace("'", "''") + "'")
             Else
-                sql.Append(" AND [政治面貌]='").Append(All(5).ToString.Replace("'", "''") + "'")
+                sql.Append(" AND [政治面貌]='").Append(All(5).Replace("'", "''") + "'")
             End If
         End If
         ' This returns the StringBuilder itself, so callers must call ToString.
@@ -86,7 +86,7 @@ Public Class StudentInfoFilter
 
     Private Sub Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Search.Click
         Dim M As Filter.Filter = New Filter.Filter()
-        Dim path As String = CType(StartForm.ReturnPath(), String)
+        Dim path As String = StartForm.ReturnPath()
         M.SetPath(path)
         Dim sql As String = Nothing
         All(0) = Me.Sex.Text

@@ -197,7 +197,7 @@ Public Class StudentInformationLibrary
         Try
             ' CurrentCell is Nothing while the grid has no current cell, such as with no rows. The
             ' Try then leaves SelectedRow at its previous value.
-            SelectedRow = StudentInformationDataGridView.CurrentCell.RowIndex.ToString
+            SelectedRow = StudentInformationDataGridView.CurrentCell.RowIndex
         Catch ex As Exception
         End Try
     End Sub
